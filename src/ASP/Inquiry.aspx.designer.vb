@@ -5,6 +5,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()> _
     Public Class inquiry_aspx
         Inherits Global.Inquiry
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         Private Shared __stringResource As Object

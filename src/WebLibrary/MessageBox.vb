@@ -1,0 +1,27 @@
+Namespace Pelravia.WebLibrary
+
+    ''' <summary>
+    ''' Shows a message to the user as a browser alert on the page being answered.
+    ''' </summary>
+    Public Class MessageBox
+
+        Public Enum eMessageType
+            Info
+            Err
+        End Enum
+
+        ''' <summary>
+        ''' Registers an alert with the message on the current page. An empty message shows nothing.
+        ''' </summary>
+        Public Shared Sub Show(ByVal message As String, Optional ByVal messageType As eMessageType = eMessageType.Info)
+            Dim page As System.Web.UI.Page = TryCast(HttpContext.Current.Handler, System.Web.UI.Page)
+            If page Is Nothing OrElse String.IsNullOrEmpty(message) Then
+                Return
+            End If
+            page.ClientScript.RegisterStartupScript(GetType(MessageBox), messageType.ToString(), _
+                "alert('" & HttpUtility.JavaScriptStringEncode(message) & "');", True)
+        End Sub
+
+    End Class
+
+End Namespace
