@@ -29,7 +29,7 @@ http {
     }
 }
 EOF
-MONO_IOMAP=all fastcgi-mono-server4 --applications=/:"$site" --socket=unix:"$run/fastcgi.sock" &
+fastcgi-mono-server4 --applications=/:"$site" --socket=unix:"$run/fastcgi.sock" &
 fastcgi=$!
 nginx -e "$run/error.log" -p "$run" -c "$run/nginx.conf" &
 web=$!
