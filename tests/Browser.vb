@@ -13,7 +13,7 @@ Public Class Browser
     Private ReadOnly client As HttpClient
     Private action As Uri
     Public Html As String
-    Public ReadOnly Fields As New Dictionary(Of String, String)
+    Private ReadOnly Fields As New Dictionary(Of String, String)
 
     Public Sub New(ByVal site As Site, ByVal path As String)
         client = New HttpClient(New HttpClientHandler() With {.CookieContainer = New CookieContainer()})

@@ -12,12 +12,6 @@ Namespace ASP
             Me.AppRelativeVirtualPath = "~/UserControls/PelraviaDatePicker.ascx"
         End Sub
 
-        Protected Overrides ReadOnly Property SupportAutoEvents() As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
         <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Private Function __BuildControluxDate() As System.Web.UI.WebControls.TextBox
             Dim textBox As New System.Web.UI.WebControls.TextBox()
