@@ -14,10 +14,10 @@ Namespace Pelravia.WebLibrary
         ''' Registers an alert with the message on the current page. An empty message shows nothing.
         ''' </summary>
         Public Shared Sub Show(ByVal message As String, Optional ByVal messageType As eMessageType = eMessageType.Info)
-            Dim page As System.Web.UI.Page = TryCast(HttpContext.Current.Handler, System.Web.UI.Page)
-            If page Is Nothing OrElse String.IsNullOrEmpty(message) Then
+            If String.IsNullOrEmpty(message) Then
                 Return
             End If
+            Dim page As System.Web.UI.Page = DirectCast(HttpContext.Current.Handler, System.Web.UI.Page)
             page.ClientScript.RegisterStartupScript(GetType(MessageBox), messageType.ToString(), _
                 "alert('" & HttpUtility.JavaScriptStringEncode(message) & "');", True)
         End Sub
