@@ -8,14 +8,14 @@ Namespace MelleLio.WsHelpDesk.Proxy
     Public Class RequestClient
 
         ''' <summary>
-        ''' Letters of credit: isImport "1" keeps import ones, any other value export ones.
+        ''' Letters of credit: isImport "1", or none as on the page opened without it, keeps import ones; any other value export ones.
         ''' </summary>
         Public Function Load_LCInquiry(ByVal accountId As String, ByVal isImport As String, ByVal systemId As String, _
                                        ByVal referenceNo As String, ByVal beneficiary As String, ByVal currencyCode As String, _
                                        ByVal fromLastShipmentDate As String, ByVal toLastShipmentDate As String, _
                                        ByVal orgElementId As String) As DataSet
             Return Find("LC", accountId, orgElementId, Function(row) _
-                CBool(row("IsImport")) = (isImport = "1") AndAlso Equal(row, "SYSTEMId", systemId) AndAlso _
+                CBool(row("IsImport")) = (isImport Is Nothing OrElse isImport = "1") AndAlso Equal(row, "SYSTEMId", systemId) AndAlso _
                 Contains(row, "LCReferenceNo", referenceNo) AndAlso Contains(row, "BeneficiaryName", beneficiary) AndAlso _
                 Equal(row, "currencyCode", currencyCode) AndAlso _
                 Within(row, "lastshipmentdate", fromLastShipmentDate, toLastShipmentDate))

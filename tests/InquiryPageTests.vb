@@ -149,9 +149,11 @@ Public Class InquiryPageTests
 
     <Fact>
     Public Sub LetterOfCreditSearchFollowsImportOrExportInTheAddress()
-        Dim importPage As New Browser(site, "Inquiry.aspx?IsImport=1")
-        importPage.Click("uxSearch")
-        Assert.Equal(Enumerable.Range(1001, 10).Select(Function(id) id.ToString()), importPage.Links("LCInquiryDetails.aspx", "id"))
+        For Each path In {"Inquiry.aspx?IsImport=1", "Inquiry.aspx"}
+            Dim importPage As New Browser(site, path)
+            importPage.Click("uxSearch")
+            Assert.Equal(Enumerable.Range(1001, 10).Select(Function(id) id.ToString()), importPage.Links("LCInquiryDetails.aspx", "id"))
+        Next
         Dim exportPage As New Browser(site, "Inquiry.aspx?IsImport=0")
         exportPage.Click("uxSearch")
         Assert.Equal({"2001", "2002", "2003"}, exportPage.Links("LCInquiryDetails.aspx", "id"))
@@ -171,6 +173,9 @@ Public Class InquiryPageTests
         page.Click(clear)
         Assert.All(boxes, Sub(box) Assert.Equal("", page.Value(box)))
         Assert.NotEmpty(results)
+        Assert.Equal(results, page.Links("LCInquiryHistory.aspx", LinkKey(product)))
+        Assert.Equal(product, page.Value("Product"))
+        page.Click(search)
         Assert.Equal(results, page.Links("LCInquiryHistory.aspx", LinkKey(product)))
     End Sub
 
