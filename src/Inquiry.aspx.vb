@@ -1,10 +1,8 @@
 #Region " Imports "
 
-Imports System.Text
 Imports System.Web
 Imports System.Web.UI
 Imports System.Web.UI.WebControls
-Imports Pelravia.Bank
 Imports Pelravia.UserControls
 Imports Pelravia.WebLibrary
 
@@ -71,10 +69,7 @@ Partial Class Inquiry
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub LoadLCInquiry()
-        Dim dataAccessOptions As New AdDataAccessOptions()
-        Dim parameters As New Dictionary(Of String, Object)()
-        Dim dsCustomers As New DataSet()
-        Dim query As New StringBuilder()
+        Dim dsCustomers As DataSet
         Try
             Dim clsobj As New MelleLio.WsHelpDesk.Proxy.RequestClient
             ' IsImport is read from the query string on every search, not from the session copy,
@@ -231,10 +226,7 @@ Partial Class Inquiry
     ''' uxGridSgInquiry, or "Record does not exists." is shown when no rows match.
     ''' </summary>
     Private Sub LoadSGInquiry()
-        Dim dataAccessOptions As New AdDataAccessOptions()
-        Dim parameters As New Dictionary(Of String, Object)()
-        Dim dsCustomers As New DataSet()
-        Dim query As New StringBuilder()
+        Dim dsCustomers As DataSet
         Try
             Dim clsobj As New MelleLio.WsHelpDesk.Proxy.RequestClient
             ' SG text filters are passed as typed, untrimmed. Only the two shipment dates are
@@ -298,10 +290,7 @@ Partial Class Inquiry
     ''' range. Each range may be empty.
     ''' </summary>
     Private Sub LoadBGInquiry()
-        Dim dataAccessOptions As New AdDataAccessOptions()
-        Dim parameters As New Dictionary(Of String, Object)()
-        Dim dsCustomers As New DataSet()
-        Dim query As New StringBuilder()
+        Dim dsCustomers As DataSet
         Try
             Dim clsobj As New MelleLio.WsHelpDesk.Proxy.RequestClient
             dsCustomers = clsobj.Load_BGInquiry(Session("HelpDesk_AccountId"), uxBgSystemId.Text, uxBgApplicantName.Text, uxBgBeneficiary.Text, _
