@@ -69,27 +69,27 @@ Partial Class Inquiry
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub LoadLCInquiry()
-        Dim dsCustomers As DataSet
+        Dim dsInquiry As DataSet
         Try
-            Dim clsobj As New MelleLio.WsHelpDesk.Proxy.RequestClient
+            Dim helpDeskClient As New MelleLio.WsHelpDesk.Proxy.RequestClient
             ' IsImport is read from the query string on every search, not from the session copy,
             ' so paging and searching depend on the page URL keeping that parameter. Text filters
             ' are trimmed here; the dates are passed as entered.
-            dsCustomers = clsobj.Load_LCInquiry(Session("HelpDesk_AccountId"), Request.QueryString("IsImport"), uxSystemID.Text.Trim(), uxReferenceNo.Text.Trim(), uxBeneficiary.Text.Trim(), uxCurrencyCode.Text.Trim(), uxFromLastShipmentDate.Text, uxToLastShipmentDate.Text, SessionHelper.SelectedAccountOrgElementId)
-            If dsCustomers IsNot Nothing Then
+            dsInquiry = helpDeskClient.Load_LCInquiry(Session("HelpDesk_AccountId"), Request.QueryString("IsImport"), uxSystemID.Text.Trim(), uxReferenceNo.Text.Trim(), uxBeneficiary.Text.Trim(), uxCurrencyCode.Text.Trim(), uxFromLastShipmentDate.Text, uxToLastShipmentDate.Text, SessionHelper.SelectedAccountOrgElementId)
+            If dsInquiry IsNot Nothing Then
                 ' Assumes a non-Nothing result holds at least one table. When the service returns
                 ' Nothing, the grid, the panel and any earlier results are left as they were and
                 ' no message is shown.
-                If dsCustomers.Tables(0).Rows.Count > 0 Then
+                If dsInquiry.Tables(0).Rows.Count > 0 Then
 
-                    uxLCInquiryGrid.DataSource = dsCustomers
+                    uxLCInquiryGrid.DataSource = dsInquiry
                     uxLCInquiryGrid.DataBind()
 
                     uxGridPanel.Visible = True
                 Else
                     ' The empty set is still bound so rows from an earlier search are cleared
                     ' before the panel is hidden.
-                    uxLCInquiryGrid.DataSource = dsCustomers
+                    uxLCInquiryGrid.DataSource = dsInquiry
                     uxLCInquiryGrid.DataBind()
 
                     uxGridPanel.Visible = False
@@ -226,21 +226,21 @@ Partial Class Inquiry
     ''' uxGridSgInquiry, or "Record does not exists." is shown when no rows match.
     ''' </summary>
     Private Sub LoadSGInquiry()
-        Dim dsCustomers As DataSet
+        Dim dsInquiry As DataSet
         Try
-            Dim clsobj As New MelleLio.WsHelpDesk.Proxy.RequestClient
+            Dim helpDeskClient As New MelleLio.WsHelpDesk.Proxy.RequestClient
             ' SG text filters are passed as typed, untrimmed. Only the two shipment dates are
             ' trimmed.
-            dsCustomers = clsobj.Load_SGInquiry(Session("HelpDesk_AccountId"), uxSGSystemId.Text, uxSgApplicantName.Text, _
+            dsInquiry = helpDeskClient.Load_SGInquiry(Session("HelpDesk_AccountId"), uxSGSystemId.Text, uxSgApplicantName.Text, _
                                                 uxSgShipperName.Text, uxSgVoyageFlightNo.Text, uxSgShipperCompName.Text, _
                                                 uxSgCurrencyCode.Text, uxFromSgShipmentDate.Text.Trim(), uxToSgShipmentDate.Text.Trim(), SessionHelper.SelectedAccountOrgElementId)
-            If dsCustomers IsNot Nothing Then
-                If dsCustomers.Tables(0).Rows.Count > 0 Then
-                    uxGridSgInquiry.DataSource = dsCustomers
+            If dsInquiry IsNot Nothing Then
+                If dsInquiry.Tables(0).Rows.Count > 0 Then
+                    uxGridSgInquiry.DataSource = dsInquiry
                     uxGridSgInquiry.DataBind()
                     uxsgPanel.Visible = True
                 Else
-                    uxGridSgInquiry.DataSource = dsCustomers
+                    uxGridSgInquiry.DataSource = dsInquiry
                     uxGridSgInquiry.DataBind()
                     uxsgPanel.Visible = False
                     MessageBox.Show("Record does not exists.")
@@ -290,19 +290,19 @@ Partial Class Inquiry
     ''' range. Each range may be empty.
     ''' </summary>
     Private Sub LoadBGInquiry()
-        Dim dsCustomers As DataSet
+        Dim dsInquiry As DataSet
         Try
-            Dim clsobj As New MelleLio.WsHelpDesk.Proxy.RequestClient
-            dsCustomers = clsobj.Load_BGInquiry(Session("HelpDesk_AccountId"), uxBgSystemId.Text, uxBgApplicantName.Text, uxBgBeneficiary.Text, _
+            Dim helpDeskClient As New MelleLio.WsHelpDesk.Proxy.RequestClient
+            dsInquiry = helpDeskClient.Load_BGInquiry(Session("HelpDesk_AccountId"), uxBgSystemId.Text, uxBgApplicantName.Text, uxBgBeneficiary.Text, _
                                                 uxBgPurpose.Text, uxBgNo.Text, uxBgCurrencyCode.Text, uxBgFromSanctionDate.Text, _
                                                 uxBgToSanctionDate.Text, uxBgFromExpiryDate.Text, uxBgToExpiryDate.Text, SessionHelper.SelectedAccountOrgElementId)
-            If dsCustomers IsNot Nothing Then
-                If dsCustomers.Tables(0).Rows.Count > 0 Then
-                    uxBgInquiryGrid.DataSource = dsCustomers
+            If dsInquiry IsNot Nothing Then
+                If dsInquiry.Tables(0).Rows.Count > 0 Then
+                    uxBgInquiryGrid.DataSource = dsInquiry
                     uxBgInquiryGrid.DataBind()
                     uxBgPanel.Visible = True
                 Else
-                    uxBgInquiryGrid.DataSource = dsCustomers
+                    uxBgInquiryGrid.DataSource = dsInquiry
                     uxBgInquiryGrid.DataBind()
                     uxBgPanel.Visible = False
                     MessageBox.Show("Record does not exists.")
@@ -319,7 +319,7 @@ Partial Class Inquiry
 #End Region
 
 #Region "SG Inquiry"
-    Protected Sub uxsgSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxSgSearch.Click
+    Protected Sub uxSgSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxSgSearch.Click
         Try
 
             ' Same rule as the LC search: both shipment dates or neither.
@@ -394,7 +394,7 @@ Partial Class Inquiry
 #Region "BG Inquiry"
 
 
-    Protected Sub uxbgSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxBgSearch.Click
+    Protected Sub uxBgSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxBgSearch.Click
         Try
 
             If uxBgFromSanctionDate.Text <> String.Empty And uxBgToSanctionDate.Text = String.Empty Then
@@ -456,7 +456,7 @@ Partial Class Inquiry
         End Try
     End Sub
 
-    Protected Sub uxGridBgInquiry_PageIndexChanging(ByVal sender As Object, _
+    Protected Sub uxBgInquiryGrid_PageIndexChanging(ByVal sender As Object, _
                                       ByVal e As System.Web.UI.WebControls.GridViewPageEventArgs) _
         Handles uxBgInquiryGrid.PageIndexChanging
 
@@ -468,7 +468,7 @@ Partial Class Inquiry
         End Try
     End Sub
 
-    Protected Sub uxGridBgInquiry_RowDataBound(ByVal sender As Object, _
+    Protected Sub uxBgInquiryGrid_RowDataBound(ByVal sender As Object, _
                                         ByVal e As System.Web.UI.WebControls.GridViewRowEventArgs) _
         Handles uxBgInquiryGrid.RowDataBound
         Try
