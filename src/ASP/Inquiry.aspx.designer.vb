@@ -187,9 +187,7 @@ Namespace ASP
         End Function
 
         Public Sub __DataBinding__control5(ByVal sender As Object, ByVal e As System.EventArgs)
-            Dim dataItemContainer As System.Web.UI.IDataItemContainer
             Dim target As System.Web.UI.WebControls.ImageButton = CType(sender, System.Web.UI.WebControls.ImageButton)
-            dataItemContainer = CType(target.BindingContainer, System.Web.UI.IDataItemContainer)
             target.CommandName = System.Convert.ToString(Me.Eval("SYSTEMId"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
 
@@ -236,9 +234,7 @@ Namespace ASP
         End Function
 
         Public Sub __DataBinding__control10(ByVal sender As Object, ByVal e As System.EventArgs)
-            Dim dataItemContainer As System.Web.UI.IDataItemContainer
             Dim target As System.Web.UI.WebControls.ImageButton = CType(sender, System.Web.UI.WebControls.ImageButton)
-            dataItemContainer = CType(target.BindingContainer, System.Web.UI.IDataItemContainer)
             target.CommandName = System.Convert.ToString(Me.Eval("SYSTEMId"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
 
@@ -655,9 +651,7 @@ Namespace ASP
         End Function
 
         Public Sub __DataBinding__control40(ByVal sender As Object, ByVal e As System.EventArgs)
-            Dim dataItemContainer As System.Web.UI.IDataItemContainer
             Dim target As System.Web.UI.WebControls.ImageButton = CType(sender, System.Web.UI.WebControls.ImageButton)
-            dataItemContainer = CType(target.BindingContainer, System.Web.UI.IDataItemContainer)
             target.CommandName = System.Convert.ToString(Me.Eval("SYSTEMId"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
 
@@ -704,9 +698,7 @@ Namespace ASP
         End Function
 
         Public Sub __DataBinding__control45(ByVal sender As Object, ByVal e As System.EventArgs)
-            Dim dataItemContainer As System.Web.UI.IDataItemContainer
             Dim target As System.Web.UI.WebControls.ImageButton = CType(sender, System.Web.UI.WebControls.ImageButton)
-            dataItemContainer = CType(target.BindingContainer, System.Web.UI.IDataItemContainer)
             target.CommandName = System.Convert.ToString(Me.Eval("SYSTEMId"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
 
@@ -1172,9 +1164,7 @@ Namespace ASP
         End Function
 
         Public Sub __DataBinding__control78(ByVal sender As Object, ByVal e As System.EventArgs)
-            Dim dataItemContainer As System.Web.UI.IDataItemContainer
             Dim target As System.Web.UI.WebControls.ImageButton = CType(sender, System.Web.UI.WebControls.ImageButton)
-            dataItemContainer = CType(target.BindingContainer, System.Web.UI.IDataItemContainer)
             target.CommandName = System.Convert.ToString(Me.Eval("SYSTEMId"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
 
@@ -1221,9 +1211,7 @@ Namespace ASP
         End Function
 
         Public Sub __DataBinding__control83(ByVal sender As Object, ByVal e As System.EventArgs)
-            Dim dataItemContainer As System.Web.UI.IDataItemContainer
             Dim target As System.Web.UI.WebControls.ImageButton = CType(sender, System.Web.UI.WebControls.ImageButton)
-            dataItemContainer = CType(target.BindingContainer, System.Web.UI.IDataItemContainer)
             target.CommandName = System.Convert.ToString(Me.Eval("SYSTEMId"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
 
