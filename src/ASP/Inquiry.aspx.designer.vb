@@ -442,7 +442,6 @@ Namespace ASP
         Private Sub __BuildControl__control2(ByVal __ctrl As System.Web.UI.WebControls.DataControlFieldCollection)
             Dim historyField As System.Web.UI.WebControls.TemplateField = Me.__BuildControl__control3()
             __ctrl.Add(historyField)
-            Dim statusField As System.Web.UI.WebControls.BoundField
             Dim detailsField As System.Web.UI.WebControls.TemplateField = Me.__BuildControl__control8()
             __ctrl.Add(detailsField)
             Dim systemIdField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control13()
@@ -459,7 +458,7 @@ Namespace ASP
             __ctrl.Add(issueDateField)
             Dim shipmentDateField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control31()
             __ctrl.Add(shipmentDateField)
-            statusField = Me.__BuildControl__control34()
+            Dim statusField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control34()
             __ctrl.Add(statusField)
         End Sub
 
@@ -927,7 +926,6 @@ Namespace ASP
         Private Sub __BuildControl__control37(ByVal __ctrl As System.Web.UI.WebControls.DataControlFieldCollection)
             Dim historyField As System.Web.UI.WebControls.TemplateField = Me.__BuildControl__control38()
             __ctrl.Add(historyField)
-            Dim documentNoField, shipmentDateField As System.Web.UI.WebControls.BoundField
             Dim detailsField As System.Web.UI.WebControls.TemplateField = Me.__BuildControl__control43()
             __ctrl.Add(detailsField)
             Dim systemIdField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control48()
@@ -944,9 +942,9 @@ Namespace ASP
             __ctrl.Add(goodsAmountField)
             Dim goodsCurrencyField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control66()
             __ctrl.Add(goodsCurrencyField)
-            documentNoField = Me.__BuildControl__control69()
+            Dim documentNoField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control69()
             __ctrl.Add(documentNoField)
-            shipmentDateField = Me.__BuildControl__control72()
+            Dim shipmentDateField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control72()
             __ctrl.Add(shipmentDateField)
         End Sub
 
@@ -1461,7 +1459,6 @@ Namespace ASP
         Private Sub __BuildControl__control75(ByVal __ctrl As System.Web.UI.WebControls.DataControlFieldCollection)
             Dim historyField As System.Web.UI.WebControls.TemplateField = Me.__BuildControl__control76()
             __ctrl.Add(historyField)
-            Dim currencyField, sanctionDateField, expiryDateField As System.Web.UI.WebControls.BoundField
             Dim detailsField As System.Web.UI.WebControls.TemplateField = Me.__BuildControl__control81()
             __ctrl.Add(detailsField)
             Dim systemIdField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control86()
@@ -1478,11 +1475,11 @@ Namespace ASP
             __ctrl.Add(purposeField)
             Dim amountField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control104()
             __ctrl.Add(amountField)
-            currencyField = Me.__BuildControl__control107()
+            Dim currencyField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control107()
             __ctrl.Add(currencyField)
-            sanctionDateField = Me.__BuildControl__control110()
+            Dim sanctionDateField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control110()
             __ctrl.Add(sanctionDateField)
-            expiryDateField = Me.__BuildControl__control113()
+            Dim expiryDateField As System.Web.UI.WebControls.BoundField = Me.__BuildControl__control113()
             __ctrl.Add(expiryDateField)
         End Sub
 
